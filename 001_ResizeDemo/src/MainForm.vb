@@ -89,7 +89,7 @@ Public Class MainForm
             Try
                 For i As Integer = 24 To 0 Step -1
                     ' Column is i Mod 5, row i \ 5; e.g. 7 gives column 2, row 1.
-                    pic(i).Location = New Point(i Mod 5 * picSize.Width, i \ 5 * picSize.Height + RichLabel1.Height)
+                    pic(i).Location = New Point((i Mod 5) * picSize.Width, (i \ 5) * picSize.Height + RichLabel1.Height)
                     pic(i).Size = picSize
 
                     Invalidate()

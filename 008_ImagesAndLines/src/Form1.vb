@@ -18,7 +18,7 @@ Public Class Form1
         For i = 1 To iArr.Length
             ' Loads 01.jpg through 25.jpg, relative to the working directory; i = 1 gives "01.jpg"
             ' in iArr(0).
-            iArr(i - 1) = Image.FromFile("..\Images\" + i.ToString("00") + ".jpg")
+            iArr(i - 1) = Image.FromFile("../Images/" + i.ToString("00") + ".jpg")
         Next
     End Sub
 

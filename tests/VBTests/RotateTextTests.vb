@@ -1,0 +1,48 @@
+Public Class RotateTextTests
+
+    Private Shared Function Snapshot(ByVal control As Control) As Bitmap
+        Dim picture As New Bitmap(control.Width, control.Height)
+        control.DrawToBitmap(picture, New Rectangle(Point.Empty, control.Size))
+        Return picture
+    End Function
+
+    Private Shared Function Differs(ByVal a As Bitmap, ByVal b As Bitmap, ByVal area As Rectangle) As Boolean
+        For x As Integer = area.Left To area.Right - 1
+            For y As Integer = area.Top To area.Bottom - 1
+                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    ' J9: the text turns over the picture, and the fps box shows the frames of each second.
+    <Fact>
+    Sub TextTurnsAndTheFramesPerSecondAreShown()
+        Using form As New RotateText.Form1()
+            form.Show()
+            Dim spin As RotateText.TextSpin = Find(Of RotateText.TextSpin)(form, "TextSpin1")
+            Assert.NotNull(spin.Image)
+            Pump(200)
+            Dim early As Bitmap = Snapshot(spin)
+            Pump(1200)
+            Dim late As Bitmap = Snapshot(spin)
+            Dim fpsBox As New Rectangle(spin.Width - 155, spin.Height - 50, 150, 45)
+            Assert.True(Differs(early, late, fpsBox))
+            Assert.True(Differs(early, late, New Rectangle(0, 0, spin.Width, fpsBox.Top)))
+        End Using
+    End Sub
+
+    ' J10
+    <Fact>
+    Sub CheckBoxSwitchesDoubleBuffering()
+        Using form As New RotateText.Form1()
+            form.Show()
+            Dim spin As RotateText.TextSpin = Find(Of RotateText.TextSpin)(form, "TextSpin1")
+            Find(Of BigCheckBox)(form, "CheckBox1").Checked = True
+            Assert.True(spin.DoubleBuffer)
+            Find(Of BigCheckBox)(form, "CheckBox1").Checked = False
+            Assert.False(spin.DoubleBuffer)
+        End Using
+    End Sub
+
+End Class
