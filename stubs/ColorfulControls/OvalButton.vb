@@ -50,7 +50,7 @@ Public Class OvalButton
             Using fmt As New StringFormat()
                 fmt.Alignment = StringAlignment.Center
                 fmt.LineAlignment = StringAlignment.Center
-                g.DrawString(Me.Text, Font, text, RectangleF.op_Implicit(ClientRectangle), fmt)
+                g.DrawString(Me.Text, Font, text, ClientRectangle, fmt)
             End Using
         End Using
     End Sub
