@@ -322,6 +322,10 @@ namespace AddRangeDemo
 
 	private void ListBox1_SelectedIndexChanged(object sender, System.EventArgs e)
 	{
+		// Items.Clear in the buttons can raise this event with no item selected.
+		if (ListBox1.SelectedItem == null) {
+			return;
+		}
 		// This parse works only because every list entry is a FormBorderStyle name, so the
 		// selected text maps straight back to an enum value.
 		this.FormBorderStyle = (System.Windows.Forms.FormBorderStyle)IntegerType.FromObject(Enum.Parse(typeof(FormBorderStyle), Convert.ToString(ListBox1.SelectedItem)));
