@@ -176,7 +176,9 @@ Public Class TextSpin
             ' The angle is in degrees, turned about the control's centre.
             tMatrix.RotateAt(rotate, New PointF(bounds.Width / 2, bounds.Height / 2))
             path.Transform(tMatrix)
+            tMatrix.Dispose()
             reg = New Region(path)
+            path.Dispose()
         Else
             reg = nextRegion
         End If
@@ -208,6 +210,7 @@ Public Class TextSpin
         fpsBounds.Offset(2, 4)
         Dim fnt As New Font("Arial", 24, FontStyle.Bold)
         g.DrawString(fps, fnt, Brushes.Yellow, fpsBounds)
+        fnt.Dispose()
     End Sub
 
     Private Sub DoInvalidate()
@@ -227,9 +230,14 @@ Public Class TextSpin
             rotate = 0
         End If
         nextRegion = Nothing
-        ' This is the region painted last frame. It is Nothing before the first paint, and then
-        ' DoInvalidate repaints everything.
+        ' This is the region painted last frame together with the one the turned text will cover.
+        ' It is Nothing before the first paint, and then DoInvalidate repaints everything.
         AdvanceEffect = lastRegion
+        If Not (lastRegion Is Nothing) Then
+            Dim g As Graphics = CreateGraphics()
+            lastRegion.Union(DrawEffect(g, ClientRectangle, _RotateString, textBrush, MyBase.Font, True))
+            g.Dispose()
+        End If
     End Function
 
     ''' <summary>

@@ -29,6 +29,15 @@ Public Class RotateTextTests
             Dim fpsBox As New Rectangle(spin.Width - 155, spin.Height - 50, 150, 45)
             Assert.True(Differs(early, late, fpsBox))
             Assert.True(Differs(early, late, New Rectangle(0, 0, spin.Width, fpsBox.Top)))
+            ' Each frame repaints where the text was and where it has turned to.
+            spin.Stop()
+            Pump(200)
+            Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            Dim uncovered As Region = CType(GetType(RotateText.TextSpin).GetField("lastRegion", flags).GetValue(spin), Region).Clone()
+            uncovered.Exclude(CType(GetType(RotateText.TextSpin).GetField("invalidRegion", flags).GetValue(spin), Region))
+            Using g As Graphics = spin.CreateGraphics()
+                Assert.True(uncovered.IsEmpty(g))
+            End Using
         End Using
     End Sub
 
