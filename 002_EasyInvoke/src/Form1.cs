@@ -186,7 +186,8 @@ namespace EasyInvoke
         System.ComponentModel.IContainer components;
 		private void Button1_Click(object sender, System.EventArgs e)
 		{
-			this.Cursor = new System.Windows.Forms.Cursor(GetType(), "busy_rl.cur");
+			System.Windows.Forms.Cursor busyCursor = new System.Windows.Forms.Cursor(GetType(), "busy_rl.cur");
+			this.Cursor = busyCursor;
 			Button1.FaceColor = OvalButton.FaceColorConstant.ClearRed;
 			// Refresh paints the red face now, because in the synchronous branch the UI thread is
 			// blocked for about five seconds (5 steps × 1000 ms) and no normal repaint happens.
@@ -208,6 +209,7 @@ namespace EasyInvoke
 				dtd.BeginInvoke(5, new AsyncCallback(TaskComplete), dtd);
 			}
 			this.Cursor = System.Windows.Forms.Cursors.Default;
+			busyCursor.Dispose();
 			Button1.FaceColor = OvalButton.FaceColorConstant.FreshGreen;
 		}
 
@@ -232,7 +234,14 @@ namespace EasyInvoke
 				// Invoke blocks the worker until the UI thread has added the item, so each step is
 				// listed in order; calling ListBox1 directly from a pool thread would touch the
 				// control off its owning thread.
-				this.Invoke(aid, new object[]{s});
+				try
+				{
+					this.Invoke(aid, new object[]{s});
+				}
+				catch (InvalidOperationException) when (IsDisposed)
+				{
+					// The form was closed while the task ran, so there is no list left to add to.
+				}
 			}
 			else
 			{
