@@ -8,7 +8,7 @@ public class AddRangeDemoTests
 {
     static readonly string[] BorderStyles = { "None", "FixedSingle", "Fixed3D", "FixedDialog", "Sizable", "FixedToolWindow", "SizableToolWindow" };
 
-    // J19 and J20: Add and AddRange each fill the list with the seven names once a round.
+    // Add and AddRange each fill the list with the seven names once a round.
     [Theory]
     [InlineData("Button1")]
     [InlineData("Button2")]
@@ -27,7 +27,6 @@ public class AddRangeDemoTests
         }
     }
 
-    // J21
     [Fact]
     public void SelectingANameSetsTheFormsBorderStyle()
     {

@@ -18,7 +18,7 @@ public class BeginUpdateDemoTests
         return form;
     }
 
-    // J14: each round adds the 141 named colours of Color, with or without BeginUpdate.
+    // Each round adds the 141 named colours of Color, with or without BeginUpdate.
     [Theory]
     [InlineData(false)]
     [InlineData(true)]
@@ -36,7 +36,7 @@ public class BeginUpdateDemoTests
         }
     }
 
-    // J14: each item is drawn with a swatch of its colour before its name.
+    // Each item is drawn with a swatch of its colour before its name.
     [Fact]
     public void ItemsAreDrawnWithTheirColourSwatch()
     {
@@ -51,7 +51,6 @@ public class BeginUpdateDemoTests
         }
     }
 
-    // J15
     [Fact]
     public void SelectingAnItemPaintsTheLabelInThatColour()
     {

@@ -13,7 +13,7 @@ public class EasyInvokeTests
     static string[] Expected => Steps.Select(s => AppDomain.GetCurrentThreadId() + " : " + s).ToArray();
 #pragma warning restore 618
 
-    // J5: the steps run on the UI thread, under the busy cursor, and are listed before Click returns.
+    // The steps run on the UI thread, under the busy cursor, and are listed before Click returns.
     [Fact]
     public void StartListsTheStepsOnTheUIThread()
     {
@@ -26,7 +26,8 @@ public class EasyInvokeTests
         }
     }
 
-    // J6: checked, Click returns at once and a pool thread fills the list through Invoke.
+    // With the check box checked, Click returns at once and a pool thread fills the list through
+    // Invoke.
     [Fact]
     public void StartAsynchronouslyFillsTheListFromAPoolThread()
     {

@@ -24,7 +24,7 @@ Public Class ImagesAndLinesTests
         Return shot.GetPixel(x, y).ToArgb() = Color.White.ToArgb()
     End Function
 
-    ' J17: DrawLine, or FillRectangle when CheckBox1 is checked, draws white lines every 40 pixels.
+    ' DrawLine, or FillRectangle when CheckBox1 is checked, draws white lines every 40 pixels.
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
@@ -38,7 +38,7 @@ Public Class ImagesAndLinesTests
         Assert.False(IsWhite(shot, 60, 100))
     End Sub
 
-    ' J18: the pictures from ../Images are drawn at the top left, scaled or, checked, at pixel size.
+    ' The pictures from ../Images are drawn at the top left, scaled or, checked, at pixel size.
     <Theory>
     <InlineData(False)>
     <InlineData(True)>

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 Public Class NGenDemoTests
 
-    ' J16: in every ManyMethodClass each shared and instance property reads and writes the one
+    ' In every ManyMethodClass each shared and instance property reads and writes the one
     ' shared value, and every method runs.
     <Fact>
     Sub EveryPropertySharesOneValueAndEveryMethodRuns()

@@ -1,6 +1,6 @@
 Public Class OnErrorDemoTests
 
-    ' J7 and J8: each button reports all 20000 overflows on the console and its ms in its own label.
+    ' Each button reports all 20000 overflows on the console and its ms in its own label.
     <Theory>
     <InlineData("Button1", "NumericLabel1", "NumericLabel2")>
     <InlineData("Button2", "NumericLabel2", "NumericLabel1")>

@@ -14,7 +14,6 @@ Public Class ResizeDemoTests
         Next
     End Sub
 
-    ' J1
     <Fact>
     Sub StartShowsTheTwentyFivePicturesInAGridUnderTheHeader()
         UseImagesDirectory()
@@ -34,7 +33,8 @@ Public Class ResizeDemoTests
         End Using
     End Sub
 
-    ' J2 and J3: unchecked, each Resize lays the grid out; checked, it waits for Application.Idle.
+    ' With SuspendLayout unchecked, each Resize lays the grid out; checked, it waits for
+    ' Application.Idle.
     <Fact>
     Sub ResizeLaysOutAtOnceUnlessSuspendLayoutIsChecked()
         UseImagesDirectory()
@@ -53,7 +53,6 @@ Public Class ResizeDemoTests
         End Using
     End Sub
 
-    ' J4
     <Fact>
     Sub AutoWidensTheWindowToTheScreenAndShowsTheTime()
         UseImagesDirectory()

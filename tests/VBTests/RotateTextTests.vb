@@ -15,7 +15,7 @@ Public Class RotateTextTests
         Return False
     End Function
 
-    ' J9: the text turns over the picture, and the fps box shows the frames of each second.
+    ' The text turns over the picture, and the fps box shows the frames of each second.
     <Fact>
     Sub TextTurnsAndTheFramesPerSecondAreShown()
         Using form As New RotateText.Form1()
@@ -41,7 +41,6 @@ Public Class RotateTextTests
         End Using
     End Sub
 
-    ' J10
     <Fact>
     Sub CheckBoxSwitchesDoubleBuffering()
         Using form As New RotateText.Form1()

@@ -1,6 +1,6 @@
 Public Class StringPerformTests
 
-    ' J11 and J12: both buttons put U+9B5A to U+9CE4, fifty times over, into the text box.
+    ' Both buttons put U+9B5A to U+9CE4, fifty times over, into the text box.
     <Theory>
     <InlineData("Button1")>
     <InlineData("Button2")>
@@ -22,7 +22,6 @@ Public Class StringPerformTests
         End Using
     End Sub
 
-    ' J13
     <Fact>
     Sub GCButtonRunsAFullCollection()
         Using form As New StringPerform.Form1()
