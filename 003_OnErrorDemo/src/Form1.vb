@@ -31,7 +31,7 @@ Partial Public Class Form1
 
         Dim startTime As Integer
         startTime = System.Environment.TickCount
-        Me.Foo(20000)
+        Me.OnErrorLoop(20000)
         ' The elapsed milliseconds include the console writes.
         NumericLabel1.Value = System.Environment.TickCount - startTime
 
@@ -44,14 +44,14 @@ Partial Public Class Form1
 
         Dim startTime As Integer
         startTime = Environment.TickCount
-        Me.Acme(20000)
+        Me.TryCatchLoop(20000)
         NumericLabel2.Value = System.Environment.TickCount - startTime
 
         Button2.FaceColor = GeniusHirai.ColorfulControls.OvalButton.FaceColorConstant.Standard
     End Sub
 
     ' Calculate once each time.
-    Private Sub Foo(ByVal loops As Integer)
+    Private Sub OnErrorLoop(ByVal loops As Integer)
         Dim i, j, k As Integer
         'Creating error!
         For i = 1 To loops
@@ -69,13 +69,13 @@ Partial Public Class Form1
     End Sub
 
     ' Calculate once each time, using try structured exception handling.
-    Private Sub Acme(ByVal loops As Integer)
+    Private Sub TryCatchLoop(ByVal loops As Integer)
         Dim i, j, k As Integer
         ' Creating error!
         For i = 1 To loops
             Try
-                ' This is the same failing conversion as in Foo, so both timings cover identical
-                ' work.
+                ' This is the same failing conversion as in OnErrorLoop, so both timings cover
+                ' identical work.
                 j = CInt(100 / k)  'Catching error!
             Catch e As System.Exception
                 System.Console.Write(e.Message)
