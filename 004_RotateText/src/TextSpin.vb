@@ -147,7 +147,7 @@ Public Class TextSpin
     End Property
 
     Private Function DrawEffect(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal txt As String, ByVal textBrush As Brush, ByVal f As Font, ByVal computeOnly As Boolean) As Region
-        Dim canCache As Boolean = True
+        Dim buildRegion As Boolean = True
         ' Caching of textSize isn't really great, but it at least
         ' says something about the idea that code in OnPaint should
         ' be reasonably fast.
@@ -158,7 +158,7 @@ Public Class TextSpin
         ' When the bounds are unchanged and nextRegion already holds a region, that region is
         ' reused instead of rebuilding the path.
         If bounds.Equals(lastBounds) And (Not (nextRegion Is Nothing)) Then
-            canCache = False
+            buildRegion = False
         End If
         lastBounds = bounds
 
@@ -166,12 +166,11 @@ Public Class TextSpin
         ' paint, we actually need to recompute the region. Don't use
         ' the cache unless we are actually drawing.
         Dim reg As Region = Nothing
-        If canCache Then
+        If buildRegion Then
             Dim path As New Drawing2D.GraphicsPath
             ' The height of "W" serves as the em size for the path.
             Dim height As Single = g.MeasureString("W", f).Height
             path.AddString(txt, f.FontFamily, CType(f.Style, Integer), height, bounds, fmt)
-            Dim sf As RectangleF = path.GetBounds
             Dim tMatrix As New Drawing2D.Matrix
             ' The angle is in degrees, turned about the control's centre.
             tMatrix.RotateAt(rotate, New PointF(bounds.Width / 2, bounds.Height / 2))
@@ -200,10 +199,7 @@ Public Class TextSpin
         ' This is a 150 by 45 box ending 5 pixels from the right and bottom edges. It is kept in
         ' fpsRect so Timer2 repaints only it.
         fpsRect = New Rectangle(Me.Width - 155, Me.Height - 50, 150, 45)
-        Dim fpsBounds As New RectangleF(CType((Me.Width - 155), Single), _
-            CType((Me.Height - 50), Single), _
-            CType(150, Single), _
-            CType(45, Single))
+        Dim fpsBounds As New RectangleF(Me.Width - 155, Me.Height - 50, 150, 45)
         g.FillRectangle(fpsBrush, fpsBounds)
         ControlPaint.DrawBorder3D(g, fpsRect, Border3DStyle.Raised)
 
