@@ -26,7 +26,7 @@ Public Class Form1
         Dim startTick As Integer
         ' startTick is still 0 here, so this stores TickCount at entry.
         startTick = System.Environment.TickCount - startTick ' 関数開始時点での値を代入しておく
-        Dim scaling As Boolean = CheckBox1.Checked
+        Dim fillRectangles As Boolean = CheckBox1.Checked
         Dim solidBrush1 As New SolidBrush(Color.White)
         Dim pen1 As New Pen(Color.White)
         pen1.Width = 2
@@ -43,12 +43,12 @@ Public Class Form1
             ' With Width 432, x runs 0, 40, …, 400.
             For x = 0 To PictureBox1.Width Step 40
                 For y = 0 To PictureBox1.Height Step 40
-                    If scaling Then
+                    If fillRectangles Then
                         ' Starting 1 px early centres the 2-px strip on the grid line, as the pen
                         ' does.
-                        g.FillRectangle(solidBrush1, CInt(x - 1), CInt(y - 1) _
+                        g.FillRectangle(solidBrush1, x - 1, y - 1 _
                             , 2, PictureBox1.Height)
-                        g.FillRectangle(solidBrush1, -1, CInt(y - 1) _
+                        g.FillRectangle(solidBrush1, -1, y - 1 _
                             , Me.Width, 2)
                     Else
                         g.DrawLine(pen1, x, y, x, PictureBox1.Height)
@@ -66,14 +66,14 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim startTick As Integer
         startTick = System.Environment.TickCount - startTick ' 関数開始時点での値を代入しておく
-        Dim scaling As Boolean = CheckBox2.Checked
+        Dim pixelSize As Boolean = CheckBox2.Checked
         Dim g As Graphics = PictureBox1.CreateGraphics
         Dim i As Integer
         Dim idx As Integer
         For i = 1 To Convert.ToInt32(NumericUpDown1.Value)
             g.Clear(PictureBox1.BackColor)
             For idx = 0 To 24
-                If scaling Then
+                If pixelSize Then
                     ' Explicit size draws at pixel size; without it, DrawImage scales by the
                     ' image's DPI.
                     g.DrawImage(iArr(idx), 0, 0, iArr(idx).Width, iArr(idx).Height)
