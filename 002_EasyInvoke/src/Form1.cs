@@ -41,13 +41,7 @@ namespace EasyInvoke
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_ListBox1 != null)
-				{
-				}
 				_ListBox1 = value;
-				if (_ListBox1 != null)
-				{
-				}
 			}
 		}
 
@@ -60,13 +54,7 @@ namespace EasyInvoke
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_RichLabel1 != null)
-				{
-				}
 				_RichLabel1 = value;
-				if (_RichLabel1 != null)
-				{
-				}
 			}
 		}
 
@@ -100,13 +88,7 @@ namespace EasyInvoke
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_CheckBox1 != null)
-				{
-				}
 				_CheckBox1 = value;
-				if (_CheckBox1 != null)
-				{
-				}
 			}
 		}
 

@@ -57,13 +57,7 @@ namespace BeginUpdateDemo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                if (this._NumericLabel1 is not null)
-                {
-                }
                 this._NumericLabel1 = value;
-                if (this._NumericLabel1 is not null)
-                {
-                }
             }
         }
 
@@ -77,13 +71,7 @@ namespace BeginUpdateDemo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                if (this._CheckBox1 is not null)
-                {
-                }
                 this._CheckBox1 = value;
-                if (this._CheckBox1 is not null)
-                {
-                }
             }
         }
 
@@ -97,13 +85,7 @@ namespace BeginUpdateDemo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                if (this._NumericUpDown1 is not null)
-                {
-                }
                 this._NumericUpDown1 = value;
-                if (this._NumericUpDown1 is not null)
-                {
-                }
             }
         }
 
@@ -164,13 +146,7 @@ namespace BeginUpdateDemo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                if (this._Label1 is not null)
-                {
-                }
                 this._Label1 = value;
-                if (this._Label1 is not null)
-                {
-                }
             }
         }
 
@@ -183,13 +159,7 @@ namespace BeginUpdateDemo
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                if (this._Label2 is not null)
-                {
-                }
                 this._Label2 = value;
-                if (this._Label2 is not null)
-                {
-                }
             }
         }
 
@@ -207,7 +177,7 @@ namespace BeginUpdateDemo
             CheckBox1 = new GeniusHirai.ColorfulControls.BigCheckBox();
             NumericUpDown1 = new NumericUpDown();
             Label2 = new Label();
-            (NumericUpDown1).BeginInit();
+            NumericUpDown1.BeginInit();
             SuspendLayout();
             // 
             // Button1
@@ -306,7 +276,7 @@ namespace BeginUpdateDemo
             Font = new Font("MS UI Gothic", 24f, FontStyle.Regular, GraphicsUnit.Point, Convert.ToByte(128));
             Name = "Form1";
             Text = "アイテムの追加";
-            (NumericUpDown1).EndInit();
+            NumericUpDown1.EndInit();
             ResumeLayout(false);
         }
 
@@ -392,7 +362,7 @@ namespace BeginUpdateDemo
                 if (CheckBox1.Checked)
                     ListBox1.BeginUpdate();
                 //試行回数分ループ処理を繰り返す
-                for (int i = 1, loopTo = 試験回数; i <= loopTo; i++)
+                for (int i = 1; i <= 試験回数; i++)
                 {
                     // The reflection lookup sits inside the outer loop, so each round repeats it.
                     // That cost is part of the timed work in both modes.

@@ -6,7 +6,6 @@ using System.Resources;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using GeniusHirai.ColorfulControls;
 
 namespace AddRangeDemo
@@ -61,11 +60,7 @@ namespace AddRangeDemo
 			get { return _Label1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (_Label1 != null) {
-				}
 				_Label1 = value;
-				if (_Label1 != null) {
-				}
 			}
 		}
 
@@ -73,11 +68,7 @@ namespace AddRangeDemo
 			get { return _NumericUpDown1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (_NumericUpDown1 != null) {
-				}
 				_NumericUpDown1 = value;
-				if (_NumericUpDown1 != null) {
-				}
 			}
 		}
 
@@ -85,11 +76,7 @@ namespace AddRangeDemo
 			get { return _RichLabel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (_RichLabel1 != null) {
-				}
 				_RichLabel1 = value;
-				if (_RichLabel1 != null) {
-				}
 			}
 		}
 
@@ -97,11 +84,7 @@ namespace AddRangeDemo
 			get { return _NumericLabel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set {
-				if (_NumericLabel1 != null) {
-				}
 				_NumericLabel1 = value;
-				if (_NumericLabel1 != null) {
-				}
 			}
 		}
 
@@ -291,7 +274,7 @@ namespace AddRangeDemo
 		// counts can show 0 or a jumpy time.
 		int t1 = Environment.TickCount;
 		int Counter = 1;
-		while ((Counter <= Count)) {
+		while (Counter <= Count) {
 			// Enum.GetNames returns the seven FormBorderStyle names, so each round adds seven
 			// items. The default 2000 rounds gives 14000 entries.
 			foreach (string item in Enum.GetNames(typeof(System.Windows.Forms.FormBorderStyle))) {
@@ -310,11 +293,11 @@ namespace AddRangeDemo
 		int t1 = Environment.TickCount;
 
 		int Counter = 1;
-		while ((Counter <= Count)) {
+		while (Counter <= Count) {
 			// One AddRange call per round adds the same seven names as the inner loop in
 			// Button1_Click, so both buttons fill the list with identical contents and only the
 			// adding method differs.
-			ListBox1.Items.AddRange((string[])Enum.GetNames(typeof(System.Windows.Forms.FormBorderStyle)));
+			ListBox1.Items.AddRange(Enum.GetNames(typeof(System.Windows.Forms.FormBorderStyle)));
 			Counter = checked(Counter + 1);
 		}
 		NumericLabel1.Value = checked(Environment.TickCount - t1);
@@ -328,7 +311,7 @@ namespace AddRangeDemo
 		}
 		// This parse works only because every list entry is a FormBorderStyle name, so the
 		// selected text maps straight back to an enum value.
-		this.FormBorderStyle = (System.Windows.Forms.FormBorderStyle)IntegerType.FromObject(Enum.Parse(typeof(FormBorderStyle), Convert.ToString(ListBox1.SelectedItem)));
+		this.FormBorderStyle = (System.Windows.Forms.FormBorderStyle)Enum.Parse(typeof(FormBorderStyle), Convert.ToString(ListBox1.SelectedItem));
 	}
     }
 }
