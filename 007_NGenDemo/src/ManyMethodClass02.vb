@@ -6,7 +6,7 @@
 ''' nothing and leaves s_num as it was.
 ''' </summary>
 Public Class ManyMethodClass02
-#Region "a01..a50"
+#Region "Members"
     ''' <summary>
     ''' This single shared field is the only storage in the class. All fifty shared and all fifty
     ''' instance properties read and write it. A write through any of them, on the type or on any

@@ -1,4 +1,4 @@
-#Region " ø"
+#Region "ManyMethodClass07"
 ''' <summary>
 ''' Holds 100 Integer properties (50 Shared, 50 per instance) and 100 methods (50 Shared, 50 per
 ''' instance). All 100 properties are backed by the single Shared field s_num, so the class stores
@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class ManyMethodClass07
 
-#Region " ¸ô–¼"
+#Region "Property"
 
     ' Field
     Private Shared s_num As Integer

@@ -840,301 +840,301 @@ Public Class ManyMethodClass14
 		' 123 + 654 = 777, which ToString turns into "777". The sum is far below Integer.MaxValue,
 		' so the overflow check that Visual Basic applies to Integer addition never throws here.
 		' Changing either constant keeps this true only while the sum stays within Integer range.
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod02()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod03()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod04()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod05()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod06()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod07()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod08()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod09()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod10()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod11()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod12()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod13()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod14()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod15()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod16()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod17()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod18()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod19()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod20()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod21()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod22()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod23()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod24()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod25()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod26()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod27()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod28()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod29()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod30()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod31()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod32()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod33()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod34()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod35()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod36()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod37()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod38()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod39()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod40()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod41()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod42()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod43()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod44()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod45()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod46()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod47()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod48()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod49()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Shared Sub sMethod50()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	''' <summary>
 	''' The fifty instance methods iMethod01 to iMethod50 repeat the shared-method body. They do not
@@ -1146,300 +1146,300 @@ Public Class ManyMethodClass14
 
 		' The result is the same fixed sum as in the shared methods: 123 + 654 = 777, giving
 		' "777". The result stays local and is dropped when the Sub returns.
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod02()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod03()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod04()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod05()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod06()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod07()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod08()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod09()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod10()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod11()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod12()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod13()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod14()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod15()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod16()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod17()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod18()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod19()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod20()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod21()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod22()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod23()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod24()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod25()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod26()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod27()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod28()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod29()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod30()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod31()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod32()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod33()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod34()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod35()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod36()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod37()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod38()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod39()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod40()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod41()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod42()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod43()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod44()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod45()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod46()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod47()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod48()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod49()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 	Sub iMethod50()
 		Dim lcNum01 As Integer = 123
 		Dim lcNum02 As Integer = 654
 
-		Dim lcName As String = (lcNum01 + lcNum02).ToString()
+		Dim lcSum As String = (lcNum01 + lcNum02).ToString()
 	End Sub
 End Class
